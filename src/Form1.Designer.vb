@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents SET_DATA_HID As System.Windows.Forms.Button
+    Private WithEvents SET_NT_USER_HID As System.Windows.Forms.Button
+    Private WithEvents SET_TIMER_HID As System.Windows.Forms.Button
+    Private WithEvents SET_COUNTER_HID As System.Windows.Forms.Button
+    Private WithEvents EDIT_COUNTER_HID As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_TIMER_HID As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_NT_USER_HID As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_SERIAL_NBR_HID As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_DATA_PARTITION_HID As System.Windows.Forms.TextBox
+    Private WithEvents GET_SERIAL_NBR_HID As System.Windows.Forms.Button
+    Private WithEvents GET_SPECIAL_ID_HID As System.Windows.Forms.Button
+    Private WithEvents GET_DATA_HID As System.Windows.Forms.Button
+    Private WithEvents GET_MAX_NT_USER_HID As System.Windows.Forms.Button
+    Private WithEvents GET_NT_USER_HID As System.Windows.Forms.Button
+    Private WithEvents GET_TIMER_HID As System.Windows.Forms.Button
+    Private WithEvents GET_COUNTER_HID As System.Windows.Forms.Button
+    Private WithEvents EDIT_ERROR_NBR_HID As System.Windows.Forms.TextBox
+    Private WithEvents GET_ERROR_HID As System.Windows.Forms.Button
+    Private WithEvents FIRST_TINY_HID As System.Windows.Forms.Button
+    Private WithEvents EDIT_USER_KEY_HID As System.Windows.Forms.TextBox
+    Private WithEvents label10 As System.Windows.Forms.Label
+    Private WithEvents label12 As System.Windows.Forms.Label
+    Private WithEvents textBox14 As System.Windows.Forms.TextBox
+    Private WithEvents textBox15 As System.Windows.Forms.TextBox
+    Private WithEvents tabPage3 As System.Windows.Forms.TabPage
+    Private WithEvents groupBox8 As System.Windows.Forms.GroupBox
+    Private WithEvents NET_PM4 As System.Windows.Forms.Label
+    Private WithEvents NET_PM2 As System.Windows.Forms.Label
+    Private WithEvents NET_PM As System.Windows.Forms.Label
+    Private WithEvents EDIT_SERVER_IP As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_SPECIAL_ID_NET As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_SERIAL_NBR_NET As System.Windows.Forms.TextBox
+    Private WithEvents groupBox9 As System.Windows.Forms.GroupBox
+    Private WithEvents ERR_FOR_SETTING_NET As System.Windows.Forms.Label
+    Private WithEvents SET_DATA_NET As System.Windows.Forms.Button
+    Private WithEvents SET_TIMER_NET As System.Windows.Forms.Button
+    Private WithEvents SET_COUNTER_NET As System.Windows.Forms.Button
+    Private WithEvents EDIT_COUNTER_NET As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_TIMER_NET As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_NT_USER_NET As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_MAX_NT_USER_NET As System.Windows.Forms.TextBox
+    Private WithEvents EDIT_DATA_NET As System.Windows.Forms.TextBox
+    Private WithEvents GET_SERIAL_NBR_NET As System.Windows.Forms.Button
+    Private WithEvents GET_SPECIAL_ID_NET As System.Windows.Forms.Button
+    Private WithEvents GET_DATA_NET As System.Windows.Forms.Button
+    Private WithEvents GET_MAX_NT_USER_NET As System.Windows.Forms.Button
+    Private WithEvents GET_NT_USER_NET As System.Windows.Forms.Button
+    Private WithEvents GET_TIMER_NET As System.Windows.Forms.Button
+    Private WithEvents GET_COUNTER_NET As System.Windows.Forms.Button
+    Private WithEvents EDIT_ERROR_NBR_NET2 As System.Windows.Forms.TextBox
+    Private WithEvents GET_ERROR_NET2 As System.Windows.Forms.Button
+    Private WithEvents SHOW_INFO_NET As System.Windows.Forms.Button
+    Private WithEvents SET_USER_KEY_NET As System.Windows.Forms.Button
+    Private WithEvents EDIT_USER_KEY_NET As System.Windows.Forms.TextBox
+    Private WithEvents NET_PM3 As System.Windows.Forms.Label
+    Private WithEvents EDIT_ERROR_NBR_NET As System.Windows.Forms.TextBox
+
+End Class
