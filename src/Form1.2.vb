@@ -541,9 +541,9 @@ Partial Public Class Form1
 
             errorcodesingle_lbl.Text = "0,  USB dongle detect"
             errorcodesingle_lbl.ForeColor = System.Drawing.Color.Green
-            GroupBox11.Enabled = True
-            GroupBox12.Enabled = True
-            GroupBox10.Enabled = True
+            groupBox1.Enabled = True
+            groupBox2.Enabled = True
+            groupBox3.Enabled = True
             GetQuerysingle_btn.Enabled = True
             querytxt_txt.Enabled = True
 

@@ -308,8 +308,8 @@ Partial Public Class Form1
                 label15.Text = "2,  'error' missing key user"
                 label15.ForeColor = Color.Red
 
-                groupBox4.Enabled = False
-                groupBox5.Enabled = False
+                GroupBox14.Enabled = False
+                GroupBox13.Enabled = False
                 querynet_txt.Enabled = False
                 getquerynet_btn.Enabled = False
 
