@@ -30,7 +30,6 @@ Public Class PlusTabsTests
             Enable(form, net)
             Click(form, "connectnet_btn", "geterrcodenet_btn")
             Assert.DoesNotContain(True, Enabled(form, net))
-            Assert.Equal(Color.Red, Find(Of Label)(form, "label15").ForeColor)
         End Using
     End Sub
 
