@@ -85,7 +85,6 @@ Namespace AxTINYLib
         End Function
 
         Public Function GetDataPartitionHID(start As Integer, length As Integer) As String
-            If start >= DataPartition.Length Then Return ""
             Return DataPartition.Substring(start, Math.Min(length, DataPartition.Length - start))
         End Function
 
