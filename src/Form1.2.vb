@@ -116,8 +116,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SET_NT_USER_Click(sender As System.Object, e As System.EventArgs)
-        ' CInt raises an exception for text that is not a whole number. The dongle is written only
-        ' when the field parses.
+        ' Text that CInt rejects shows a message instead. The dongle is written only when the field
+        ' parses.
+        If Not ConvertsToNumber(EDIT_NT_USER.Text) Then Exit Sub
         AxTiny1.NTUser = CInt(EDIT_NT_USER.Text)
         If AxTiny1.TinyErrCode = 2 Then
             ERR_FOR_SETTING.Text = "For Setting You Have to Enter Read/Write User Key"
@@ -133,6 +134,7 @@ Partial Public Class Form1
     Private Sub SET_TIMER_Click(sender As System.Object, e As System.EventArgs)
         ' Same pattern as the data write. Code 2 means the key lacks write rights, and the timer
         ' box must hold a whole number.
+        If Not ConvertsToNumber(EDIT_TIMER.Text) Then Exit Sub
         AxTiny1.Timer = CInt(EDIT_TIMER.Text)
         If AxTiny1.TinyErrCode = 2 Then
             ERR_FOR_SETTING.Text = "For Setting You Have to Enter Read/Write User Key"
@@ -148,6 +150,7 @@ Partial Public Class Form1
     Private Sub SET_COUNTER_Click(sender As System.Object, e As System.EventArgs)
         ' Same pattern as the data write. Code 2 means the key lacks write rights, and the counter
         ' box must hold a whole number.
+        If Not ConvertsToNumber(EDIT_COUNTER.Text) Then Exit Sub
         AxTiny1.Counter = CInt(EDIT_COUNTER.Text)
         If AxTiny1.TinyErrCode = 2 Then
             ERR_FOR_SETTING.Text = "For Setting You Have to Enter Read/Write User Key"
@@ -250,6 +253,7 @@ Partial Public Class Form1
     ''' counter handlers do.
     ''' </summary>
     Private Sub SET_NT_USER_HID_Click(sender As System.Object, e As System.EventArgs) Handles SET_NT_USER_HID.Click
+        If Not ConvertsToNumber(EDIT_NT_USER_HID.Text) Then Exit Sub
         AxTiny1.NTUser = CInt(EDIT_NT_USER_HID.Text)
     End Sub
 
@@ -258,8 +262,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SET_TIMER_HID_Click(sender As System.Object, e As System.EventArgs) Handles SET_TIMER_HID.Click
-        ' CInt raises an exception on non-numeric text, so the HID timer is written only when the
-        ' box holds a whole number.
+        ' Non-numeric text shows a message instead, so the HID timer is written only when the box
+        ' holds a whole number.
+        If Not ConvertsToNumber(EDIT_TIMER_HID.Text) Then Exit Sub
         AxTiny1.SetTimerHID(CInt(EDIT_TIMER_HID.Text))
     End Sub
 
@@ -268,6 +273,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SET_COUNTER_HID_Click(sender As System.Object, e As System.EventArgs) Handles SET_COUNTER_HID.Click
+        If Not ConvertsToNumber(EDIT_COUNTER_HID.Text) Then Exit Sub
         AxTiny1.SetCounterHID(CInt(EDIT_COUNTER_HID.Text))
     End Sub
 
@@ -382,6 +388,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SET_TIMER_NET_Click(sender As System.Object, e As System.EventArgs) Handles SET_TIMER_NET.Click
+        If Not ConvertsToNumber(EDIT_TIMER_NET.Text) Then Exit Sub
         AxTiny1.Timer = CInt(EDIT_TIMER_NET.Text)
     End Sub
 
@@ -390,6 +397,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SET_COUNTER_NET_Click(sender As System.Object, e As System.EventArgs) Handles SET_COUNTER_NET.Click
+        If Not ConvertsToNumber(EDIT_COUNTER_NET.Text) Then Exit Sub
         AxTiny1.Counter = CInt(EDIT_COUNTER_NET.Text)
     End Sub
 

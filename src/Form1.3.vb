@@ -197,14 +197,16 @@ Partial Public Class Form1
         End If
         If setdatasingle_cmb.SelectedIndex() = 1 Then
             ' Convert.ToInt16 accepts only whole numbers from -32768 to 32767. For example, "100"
-            ' becomes 100. "40000" throws OverflowException, and "" or "abc" throws
-            ' FormatException. Nothing in this method catches either exception.
+            ' becomes 100. "40000", "" or "abc" shows a message, and nothing is written.
+            If Not ConvertsToNumber(setdatasingle_txt.Text, toInt16:=True) Then Exit Sub
             AxTinyPlusCtrl1.SetTPlusData(TINYLib.EnumTPlusData.TPLUS_KEY_USERPERM, Convert.ToInt16(setdatasingle_txt.Text))
         End If
         If setdatasingle_cmb.SelectedIndex() = 2 Then
+            If Not ConvertsToNumber(setdatasingle_txt.Text, toInt16:=True) Then Exit Sub
             AxTinyPlusCtrl1.SetTPlusData(TINYLib.EnumTPlusData.TPLUS_KEY_TIME, Convert.ToInt16(setdatasingle_txt.Text))
         End If
         If setdatasingle_cmb.SelectedIndex() = 3 Then
+            If Not ConvertsToNumber(setdatasingle_txt.Text, toInt16:=True) Then Exit Sub
             AxTinyPlusCtrl1.SetTPlusData(TINYLib.EnumTPlusData.TPLUS_KEY_CREDIT, Convert.ToInt16(setdatasingle_txt.Text))
         End If
     End Sub
@@ -457,10 +459,12 @@ Partial Public Class Form1
         End If
         If setdatanet_cmb.SelectedIndex() = 1 Then
             ' Same numeric rules as the single-dongle write. Text that is empty, non-numeric or
-            ' outside -32768 to 32767 throws before SetTPlusData is called.
+            ' outside -32768 to 32767 shows a message, and SetTPlusData is not called.
+            If Not ConvertsToNumber(setdatanet_txt.Text, toInt16:=True) Then Exit Sub
             AxTinyPlusCtrl1.SetTPlusData(TINYLib.EnumTPlusData.TPLUS_KEY_USERPERM, Convert.ToInt16(setdatanet_txt.Text))
         End If
         If setdatanet_cmb.SelectedIndex() = 2 Then
+            If Not ConvertsToNumber(setdatanet_txt.Text, toInt16:=True) Then Exit Sub
             AxTinyPlusCtrl1.SetTPlusData(TINYLib.EnumTPlusData.TPLUS_KEY_TIME, Convert.ToInt16(setdatanet_txt.Text))
         End If
     End Sub

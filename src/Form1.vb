@@ -137,6 +137,20 @@ Partial Public Class Form1
         Return Generator.Next(Min, Max)
     End Function
     ''' <summary>
+    ''' Checks a number box before a set handler converts it. Text that CInt, or Convert.ToInt16
+    ''' when toInt16 is True, rejects (empty, not a number or out of range) shows a message and
+    ''' returns False, so the handler writes nothing instead of throwing.
+    ''' </summary>
+    Private Function ConvertsToNumber(ByVal text As String, Optional ByVal toInt16 As Boolean = False) As Boolean
+        Try
+            Dim number As Integer = If(toInt16, Convert.ToInt16(text), CInt(text))
+            Return True
+        Catch
+            MessageBox.Show(If(toInt16, "Enter a whole number from -32768 to 32767", "Enter a whole number"))
+            Return False
+        End Try
+    End Function
+    ''' <summary>
     ''' Enables the HID key's controls. It mirrors EnableControls control for control, so a button
     ''' added to one set needs a matching line in the other.
     ''' </summary>

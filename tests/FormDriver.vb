@@ -117,4 +117,10 @@ Friend Module FormDriver
         closer.Dispose()
         Return shown
     End Function
+
+    ''' <summary>Runs an action on the form's message loop, as a click would, and returns the texts of the message boxes it opens.</summary>
+    Function MessagesOf(form As Form, action As Action) As List(Of String)
+        form.BeginInvoke(action)
+        Return CloseMessageBoxes(form, 0.5)
+    End Function
 End Module

@@ -53,8 +53,12 @@ Public Class PlusTabsTests
             Assert.Equal("a comment", ReadField(form, "getdatasingle", 2))
             Assert.Equal("25", ReadField(form, "getdatasingle", 5))
 
-            Assert.Throws(Of OverflowException)(Sub() WriteField(form, "setdatasingle", 3, "40000"))
-            Assert.Throws(Of FormatException)(Sub() WriteField(form, "setdatasingle", 3, "abc"))
+            Assert.Equal({"Enter a whole number from -32768 to 32767", "Enter a whole number from -32768 to 32767"},
+                         MessagesOf(form, Sub()
+                                              WriteField(form, "setdatasingle", 3, "40000")
+                                              WriteField(form, "setdatasingle", 3, "abc")
+                                          End Sub))
+            Assert.Equal("25", ReadField(form, "getdatasingle", 5))
         End Using
     End Sub
 
@@ -96,6 +100,9 @@ Public Class PlusTabsTests
             WriteField(form, "setdatanet", 1, "3")
             WriteField(form, "setdatanet", 2, "45")
             Assert.Equal({"net comment", "3", "45"}, {2, 3, 4}.Select(Function(i) ReadField(form, "getdatanet", i)))
+
+            Assert.Equal({"Enter a whole number from -32768 to 32767"}, MessagesOf(form, Sub() WriteField(form, "setdatanet", 1, "")))
+            Assert.Equal("3", ReadField(form, "getdatanet", 3))
         End Using
     End Sub
 

@@ -63,9 +63,9 @@ Public Class TinyTabsTests
             Assert.Equal({"new data", "4", "60", "9"}, WriteAndReadBack(form, "", {"DATA", "NT_USER", "TIMER", "COUNTER"}, {"new data", "4", "60", "9"}))
             Assert.Equal("", Texts(form, "ERR_FOR_SETTING")(0))
 
-            Type(form, "EDIT_COUNTER", "abc")
-            Assert.Throws(Of InvalidCastException)(Sub() Click(form, "SET_COUNTER"))
-            Assert.Equal(9, Tiny(form).Counter)
+            Type(form, "EDIT_NT_USER", "") : Type(form, "EDIT_COUNTER", "abc")
+            Assert.Equal({"Enter a whole number", "Enter a whole number"}, MessagesOf(form, Sub() Click(form, "SET_NT_USER", "SET_COUNTER")))
+            Assert.Equal({4, 9}, {Tiny(form).NTUser, Tiny(form).Counter})
         End Using
     End Sub
 
@@ -114,6 +114,10 @@ Public Class TinyTabsTests
         Using form = OpenOnTab(1)
             form.EnableControlsHID()
             Assert.Equal({"hid data", "6", "70", "11"}, WriteAndReadBack(form, "_HID", {"DATA", "NT_USER", "TIMER", "COUNTER"}, {"hid data", "6", "70", "11"}))
+
+            Type(form, "EDIT_TIMER_HID", "abc")
+            Assert.Equal({"Enter a whole number"}, MessagesOf(form, Sub() Click(form, "SET_TIMER_HID")))
+            Assert.Equal(70, Tiny(form).GetTimerHID())
         End Using
     End Sub
 
@@ -169,6 +173,10 @@ Public Class TinyTabsTests
         Using form = OpenOnTab(2)
             form.EnableControlsNet()
             Assert.Equal({"written data", "80", "13"}, WriteAndReadBack(form, "_NET", {"DATA", "TIMER", "COUNTER"}, {"written data", "80", "13"}))
+
+            Type(form, "EDIT_COUNTER_NET", "")
+            Assert.Equal({"Enter a whole number"}, MessagesOf(form, Sub() Click(form, "SET_COUNTER_NET")))
+            Assert.Equal(13, Tiny(form).Counter)
         End Using
     End Sub
 
