@@ -128,12 +128,14 @@ Partial Public Class Form1
         SET_DATA.Enabled = True
         SET_NT_USER.Enabled = True
     End Function
+    ' One generator serves every GetRandom call, so calls close together do not repeat a
+    ' time-based seed.
+    Private ReadOnly Generator As System.Random = New System.Random()
     ''' <summary>
     ''' Returns a value from Min up to but not including Max, so GetRandom(1, 10) gives 1 to 9.
     ''' Equal bounds return Min, and Min greater than Max throws ArgumentOutOfRangeException.
     ''' </summary>
     Function GetRandom(ByVal Min As Integer, ByVal Max As Integer) As Integer
-        Dim Generator As System.Random = New System.Random()
         Return Generator.Next(Min, Max)
     End Function
     ''' <summary>
