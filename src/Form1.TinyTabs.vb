@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public Function DisableControlsHID()
+    Public Sub DisableControlsHID()
         GET_SERIAL_NBR_HID.Enabled = False
         GET_COUNTER_HID.Enabled = False
         GET_DATA_HID.Enabled = False
@@ -23,7 +23,7 @@ Partial Public Class Form1
         SET_COUNTER_HID.Enabled = False
         SET_DATA_HID.Enabled = False
         SET_NT_USER_HID.Enabled = False
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Step one of the local sequence. Each step enables only the next button, so the order is

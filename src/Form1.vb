@@ -100,10 +100,9 @@ Partial Public Class Form1
     End Function
     ''' <summary>
     ''' Enables the local key's controls. It only sets Enabled to True and never turns controls off,
-    ''' so a later failed connection leaves them enabled. The Function has no return type and
-    ''' returns no value, so calling it is only useful for its effect on the form.
+    ''' so a later failed connection leaves them enabled.
     ''' </summary>
-    Public Function EnableControls()
+    Public Sub EnableControls()
         GET_SERIAL_NBR.Enabled = True
         GET_COUNTER.Enabled = True
         GET_DATA.Enabled = True
@@ -127,7 +126,7 @@ Partial Public Class Form1
         SET_COUNTER.Enabled = True
         SET_DATA.Enabled = True
         SET_NT_USER.Enabled = True
-    End Function
+    End Sub
     ' One generator serves every GetRandom call, so calls close together do not repeat a
     ' time-based seed.
     Private ReadOnly Generator As System.Random = New System.Random()
@@ -156,7 +155,7 @@ Partial Public Class Form1
     ''' Enables the HID key's controls. It mirrors EnableControls control for control, so a button
     ''' added to one set needs a matching line in the other.
     ''' </summary>
-    Public Function EnableControlsHID()
+    Public Sub EnableControlsHID()
         GET_SERIAL_NBR_HID.Enabled = True
         GET_COUNTER_HID.Enabled = True
         GET_DATA_HID.Enabled = True
@@ -178,13 +177,13 @@ Partial Public Class Form1
         SET_COUNTER_HID.Enabled = True
         SET_DATA_HID.Enabled = True
         SET_NT_USER_HID.Enabled = True
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Enables the network key's read, edit and set buttons. Unlike the local and HID sets, it
     ''' enables no auto-check button and no SET_NT_USER button.
     ''' </summary>
-    Public Function EnableControlsNet()
+    Public Sub EnableControlsNet()
         GET_SERIAL_NBR_NET.Enabled = True
         GET_COUNTER_NET.Enabled = True
         GET_DATA_NET.Enabled = True
@@ -203,6 +202,6 @@ Partial Public Class Form1
         SET_TIMER_NET.Enabled = True
         SET_COUNTER_NET.Enabled = True
         SET_DATA_NET.Enabled = True
-   End Function
+    End Sub
 
 End Class
